@@ -25,7 +25,6 @@ Public NotInheritable Class MainPage
     End Sub
 
     '戻るナビゲーション用イベント
-    '戻るナビゲーション用イベント
     Private Sub backButton_Click(ByVal sender As Object, ByVal e As RoutedEventArgs) Handles backButton.Click
         '非表示
         myFrame.Visibility = Windows.UI.Xaml.Visibility.Collapsed
